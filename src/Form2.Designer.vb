@@ -79,7 +79,6 @@ Partial Class Form2
         Me.Name = "Form2"
         Me.Text = "輸入學校名稱"
         Me.ResumeLayout(False)
-        Me.PerformLayout()
 
     End Sub
 

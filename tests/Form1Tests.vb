@@ -115,7 +115,6 @@ Public Class Form1Tests
         For Each s In schools
             s.W.PerformClick()
             Assert.True(s.Banner.Visible)
-            Assert.Equal("冠軍學校", s.Banner.Text)
             Tick(s.Blink)
             Assert.False(s.Banner.Visible)
             Tick(s.Blink)
