@@ -414,8 +414,8 @@ Public Class Form1
 
     Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         ' Each click creates and shows a new Form2 without waiting. Several can be open at once.
-        Dim secondfrom As Form2 = New Form2
-        secondfrom.Show()
+        Dim secondForm As Form2 = New Form2
+        secondForm.Show()
     End Sub
 
     ''' <summary>
